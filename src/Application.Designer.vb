@@ -1,0 +1,15 @@
+Option Strict On
+Option Explicit On
+
+
+
+Partial Class Application
+    
+    <Global.System.Diagnostics.DebuggerHiddenAttribute()>  _
+    Friend ReadOnly Property Info() As Global.Microsoft.VisualBasic.ApplicationServices.AssemblyInfo
+        Get
+            Dim Value As Global.Microsoft.VisualBasic.ApplicationServices.AssemblyInfo = New Global.Microsoft.VisualBasic.ApplicationServices.AssemblyInfo(Global.System.Reflection.Assembly.GetExecutingAssembly())
+            Return Value
+        End Get
+    End Property
+End Class
