@@ -12,11 +12,15 @@ Partial Public Class MainWindow
         Dim VersionDes As String = Me.Title.ToString
 
 
-        ' CurrentDeployment exists only for a ClickOnce-launched app, so running a plain build
-        ' outside a debugger fails here.
+        ' CurrentDeployment exists only for a ClickOnce-launched app, so a plain build takes the
+        ' version of its own assembly.
         If (System.Diagnostics.Debugger.IsAttached = False) Then
 
-            VersionDes = " Version - " & System.Deployment.Application.ApplicationDeployment.CurrentDeployment.CurrentVersion.ToString
+            If System.Deployment.Application.ApplicationDeployment.IsNetworkDeployed Then
+                VersionDes = " Version - " & System.Deployment.Application.ApplicationDeployment.CurrentDeployment.CurrentVersion.ToString
+            Else
+                VersionDes = " Version - " & CType(Application.Current, Application).Info.Version.ToString
+            End If
 
             IsDebug = False
         Else
@@ -38,6 +42,12 @@ Partial Public Class MainWindow
         Me.NaviButton0.Content = "Add a new record"
         ' Each click builds a new page, so entered data is not kept between visits.
         Me._mainFrame.Navigate(New pg_Network())
+    End Sub
+
+    Private Sub NaviButton0_Click(sender As Object, e As RoutedEventArgs) Handles NaviButton0.Click
+        ' The Network button puts a pg_Network in the frame before it shows this button.
+        Dim xNetworkPage As pg_Network = TryCast(Me._mainFrame.Content, pg_Network)
+        If xNetworkPage IsNot Nothing Then xNetworkPage.SaveNetwork()
     End Sub
 
 

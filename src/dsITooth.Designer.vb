@@ -1,8 +1,345 @@
 Partial Public Class dsITooth
     Inherits Global.System.Data.DataSet
     
+    Private tabletblMHCP As tblMHCPDataTable
+    
+    Private tabletblAddress As tblAddressDataTable
+    
+    Private relationFK_tblMHCP_tblAddress As Global.System.Data.DataRelation
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Sub InitClass()
+        Me.DataSetName = "dsITooth"
+        Me.tabletblMHCP = New tblMHCPDataTable()
+        MyBase.Tables.Add(Me.tabletblMHCP)
+        Me.tabletblAddress = New tblAddressDataTable()
+        MyBase.Tables.Add(Me.tabletblAddress)
+        Me.relationFK_tblMHCP_tblAddress = New Global.System.Data.DataRelation("FK_tblMHCP_tblAddress", New Global.System.Data.DataColumn() {Me.tabletblAddress.idColumn}, New Global.System.Data.DataColumn() {Me.tabletblMHCP.FK_AddressIDColumn}, false)
+        Me.Relations.Add(Me.relationFK_tblMHCP_tblAddress)
+    End Sub
+    
     Partial Public Class tblMHCPDataTable
         Inherits Global.System.Data.TypedTableBase(Of tblMHCPRow)
+        
+        Private columnid As Global.System.Data.DataColumn
+        
+        Private columnnGrpPracNo As Global.System.Data.DataColumn
+        
+        Private columnnPracNo As Global.System.Data.DataColumn
+        
+        Private columnnPartnerNo As Global.System.Data.DataColumn
+        
+        Private columnnSAMDONo As Global.System.Data.DataColumn
+        
+        Private columnfk_Values_Dicipline As Global.System.Data.DataColumn
+        
+        Private columntTitle As Global.System.Data.DataColumn
+        
+        Private columntInitials As Global.System.Data.DataColumn
+        
+        Private columntPracticeName As Global.System.Data.DataColumn
+        
+        Private columntSurname As Global.System.Data.DataColumn
+        
+        Private columntLanguage As Global.System.Data.DataColumn
+        
+        Private columntID As Global.System.Data.DataColumn
+        
+        Private columntIDType As Global.System.Data.DataColumn
+        
+        Private columntCountry As Global.System.Data.DataColumn
+        
+        Private columntProvince As Global.System.Data.DataColumn
+        
+        Private columntPlanCode As Global.System.Data.DataColumn
+        
+        Private columntPayMethod As Global.System.Data.DataColumn
+        
+        Private columntBank As Global.System.Data.DataColumn
+        
+        Private columntBnkAccName As Global.System.Data.DataColumn
+        
+        Private columntBnkBranch As Global.System.Data.DataColumn
+        
+        Private columntBnkBranchCode As Global.System.Data.DataColumn
+        
+        Private columntBnkAccNo As Global.System.Data.DataColumn
+        
+        Private columntBnkAccType As Global.System.Data.DataColumn
+        
+        Private columndRegStartDate As Global.System.Data.DataColumn
+        
+        Private columndRegEndDate As Global.System.Data.DataColumn
+        
+        Private columndSusStartDate As Global.System.Data.DataColumn
+        
+        Private columnDSusEndDate As Global.System.Data.DataColumn
+        
+        Private columntStatus As Global.System.Data.DataColumn
+        
+        Private columntLUPUser As Global.System.Data.DataColumn
+        
+        Private columntLUPDate As Global.System.Data.DataColumn
+        
+        Private columnFK_AddressID As Global.System.Data.DataColumn
+        
+        Private columntVATNo As Global.System.Data.DataColumn
+        
+        Private columntGrpPracDicipline As Global.System.Data.DataColumn
+        
+        Private columntGrpPracSubDicipline As Global.System.Data.DataColumn
+        
+        Private columntPracSubDicipline As Global.System.Data.DataColumn
+        
+        Private columntPracType As Global.System.Data.DataColumn
+        
+        Private columnnNumPartners As Global.System.Data.DataColumn
+        
+        Private columntFirstName As Global.System.Data.DataColumn
+        
+        Private columnblnIsCo As Global.System.Data.DataColumn
+        
+        Private columntTradingName As Global.System.Data.DataColumn
+        
+        Private columntCoRegNo As Global.System.Data.DataColumn
+        
+        Private columnblnDispensing As Global.System.Data.DataColumn
+        
+        Private columndteDispensing As Global.System.Data.DataColumn
+        
+        Private columndteRegEffDate As Global.System.Data.DataColumn
+        
+        Private columndteLastUpdate As Global.System.Data.DataColumn
+        
+        Private columntxtLastAction As Global.System.Data.DataColumn
+        
+        Private columnblnEDI As Global.System.Data.DataColumn
+        
+        Private columntxtEDIVAN As Global.System.Data.DataColumn
+        
+        Private columnintBHFID As Global.System.Data.DataColumn
+        
+        Private columntPrevStatus As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tblMHCP"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property idColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnid
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property nGrpPracNoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnnGrpPracNo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property nPracNoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnnPracNo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property nPartnerNoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnnPartnerNo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property nSAMDONoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnnSAMDONo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property fk_Values_DiciplineColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfk_Values_Dicipline
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property tTitleColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntTitle
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property tInitialsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntInitials
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property tPracticeNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntPracticeName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property tSurnameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntSurname
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property tLanguageColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntLanguage
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property tIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property tIDTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntIDType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property tCountryColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntCountry
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property tProvinceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntProvince
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property tPlanCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntPlanCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property tPayMethodColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntPayMethod
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property tBankColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntBank
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property tBnkAccNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntBnkAccName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property tBnkBranchColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntBnkBranch
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property tBnkBranchCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntBnkBranchCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property tBnkAccNoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntBnkAccNo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property tBnkAccTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntBnkAccType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property dRegStartDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columndRegStartDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property dRegEndDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columndRegEndDate
+            End Get
+        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -530,6 +867,160 @@ Partial Public Class dsITooth
             Return CType(Me.NewRow,tblMHCPRow)
         End Function
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New tblMHCPRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(tblMHCPRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.tblMHCPRowChangedEvent) Is Nothing) Then
+                RaiseEvent tblMHCPRowChanged(Me, New tblMHCPRowChangeEvent(CType(e.Row,tblMHCPRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.tblMHCPRowChangingEvent) Is Nothing) Then
+                RaiseEvent tblMHCPRowChanging(Me, New tblMHCPRowChangeEvent(CType(e.Row,tblMHCPRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.tblMHCPRowDeletedEvent) Is Nothing) Then
+                RaiseEvent tblMHCPRowDeleted(Me, New tblMHCPRowChangeEvent(CType(e.Row,tblMHCPRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.tblMHCPRowDeletingEvent) Is Nothing) Then
+                RaiseEvent tblMHCPRowDeleting(Me, New tblMHCPRowChangeEvent(CType(e.Row,tblMHCPRow), e.Action))
+            End If
+        End Sub
+        
+    End Class
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub tblMHCPRowChangeEventHandler(ByVal sender As Object, ByVal e As tblMHCPRowChangeEvent)
+    
+    Partial Public Class tblAddressDataTable
+        Inherits Global.System.Data.TypedTableBase(Of tblAddressRow)
+        
+        Private columnid As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tblAddress"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property idColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnid
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnid = New Global.System.Data.DataColumn("id", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnid)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid}, true))
+            Me.columnid.AutoIncrement = true
+            Me.columnid.AutoIncrementSeed = -1
+            Me.columnid.AutoIncrementStep = -1
+            Me.columnid.AllowDBNull = false
+            Me.columnid.ReadOnly = true
+            Me.columnid.Unique = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New tblAddressRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(tblAddressRow)
+        End Function
+    End Class
+    
+    Partial Public Class tblMHCPRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tabletblMHCP = CType(Me.Table,tblMHCPDataTable)
+        End Sub
+    End Class
+    
+    Partial Public Class tblAddressRow
+        Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Class tblMHCPRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As tblMHCPRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New(ByVal row As tblMHCPRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Row() As tblMHCPRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
     End Class
     
 End Class
