@@ -316,10 +316,10 @@ Public Class w_SearchandShow
             xcmdNewProv.Parameters.Add("@tPayMethod", SqlDbType.VarChar, 50).Value = xdrwMHCP_Old.Item(16)
             xcmdNewProv.Parameters.Add("@tBank", SqlDbType.VarChar, 50).Value = xdrwMHCP_Old.Item(17)
             xcmdNewProv.Parameters.Add("@tBnkAccName", SqlDbType.VarChar, 50).Value = xdrwMHCP_Old.Item(18)
-            xcmdNewProv.Parameters.Add("@tBnkBranch", SqlDbType.VarChar, 50).Value = xdrwMHCP_Old.Item(18)
-            xcmdNewProv.Parameters.Add("@tBnkBranchCode", SqlDbType.VarChar, 50).Value = xdrwMHCP_Old.Item(19)
-            xcmdNewProv.Parameters.Add("@tBnkAccNo", SqlDbType.VarChar, 50).Value = xdrwMHCP_Old.Item(20)
-            xcmdNewProv.Parameters.Add("@tBnkAccType", SqlDbType.VarChar, 50).Value = xdrwMHCP_Old.Item(20)
+            xcmdNewProv.Parameters.Add("@tBnkBranch", SqlDbType.VarChar, 50).Value = xdrwMHCP_Old.Item(19)
+            xcmdNewProv.Parameters.Add("@tBnkBranchCode", SqlDbType.VarChar, 50).Value = xdrwMHCP_Old.Item(20)
+            xcmdNewProv.Parameters.Add("@tBnkAccNo", SqlDbType.VarChar, 50).Value = xdrwMHCP_Old.Item(21)
+            xcmdNewProv.Parameters.Add("@tBnkAccType", SqlDbType.VarChar, 50).Value = xdrwMHCP_Old.Item(22)
 
             ' A blank source date is sent as DBNull. Any other value is passed as text and
             ' converted to DateTime by the provider.
@@ -349,7 +349,7 @@ Public Class w_SearchandShow
             xcmdNewProv.Parameters.Add("@tTradingName", SqlDbType.VarChar, 50).Value = xdrwMHCP_Old.Item(39)
             xcmdNewProv.Parameters.Add("@tCoRegNo", SqlDbType.VarChar, 50).Value = xdrwMHCP_Old.Item(40)
             xcmdNewProv.Parameters.Add("@blnDispensing", SqlDbType.VarChar, 50).Value = xdrwMHCP_Old.Item(41)
-            xcmdNewProv.Parameters.Add("@txtLastAction", SqlDbType.VarChar, 50).Value = xdrwMHCP_Old.Item(42)
+            xcmdNewProv.Parameters.Add("@txtLastAction", SqlDbType.VarChar, 50).Value = xdrwMHCP_Old.Item(45)
             xcmdNewProv.Parameters.Add("@blnEDI", SqlDbType.VarChar, 50).Value = xdrwMHCP_Old.Item(46)
             xcmdNewProv.Parameters.Add("@txtEDIVan", SqlDbType.VarChar, 50).Value = xdrwMHCP_Old.Item(47)
             xcmdNewProv.Parameters.Add("@intBHFID", SqlDbType.VarChar, 50).Value = xdrwMHCP_Old.Item(48)
