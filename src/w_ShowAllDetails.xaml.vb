@@ -222,7 +222,7 @@ Public Class w_ShowAllDetails
                     xAddress = xAddress & vbCr & ds.Tables("NetworkAddress").Rows(0)("tPhAd4").ToString
                 End If
 
-                tblockPhyAd.Text = tblockPhyAd.Text & vbCr & xAddress & vbNewLine & ds.Tables("NetworkAddress").Rows(0)("tPhPosCode").ToString
+                tblockPhyAd.Text = "Physical Address:" & vbCr & xAddress & vbNewLine & ds.Tables("NetworkAddress").Rows(0)("tPhPosCode").ToString
 
                 'Check movements
                 xSQL4 = "Select * from tblNetworkLog where FK_idtblMHCP = @id"
@@ -383,7 +383,7 @@ Public Class w_ShowAllDetails
             xAddress = xAddress & vbCr & ds.Tables("NetworkAddress").Rows(0)("tPhAd4").ToString
         End If
 
-        tblockPhyAd.Text = tblockPhyAd.Text & vbCr & xAddress & vbNewLine & ds.Tables("NetworkAddress").Rows(0)("tPhPosCode").ToString
+        tblockPhyAd.Text = "Physical Address:" & vbCr & xAddress & vbNewLine & ds.Tables("NetworkAddress").Rows(0)("tPhPosCode").ToString
 
         ' Advanced only after the whole row is shown, so a failed load above keeps the previous
         ' index.
@@ -464,7 +464,7 @@ Public Class w_ShowAllDetails
             xAddress = xAddress & vbCr & ds.Tables("NetworkAddress").Rows(0)("tPhAd4").ToString
         End If
 
-        tblockPhyAd.Text = tblockPhyAd.Text & vbCr & xAddress & vbNewLine & ds.Tables("NetworkAddress").Rows(0)("tPhPosCode").ToString
+        tblockPhyAd.Text = "Physical Address:" & vbCr & xAddress & vbNewLine & ds.Tables("NetworkAddress").Rows(0)("tPhPosCode").ToString
 
         ' Moved back only after the row is shown.
         xCurRecord = xCurRecord - 1

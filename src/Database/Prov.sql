@@ -42,7 +42,7 @@ CREATE TABLE dbo.tblAddress (
 GO
 
 -- The register's columns in the same order, then the network membership. The search runs its
--- criteria here too, so tTelNo and tPosCode exist as well.
+-- criteria here too: sp_InsertMHCP copies tTelNo and tPosCode from the tblAddress row FK_AddressID.
 CREATE TABLE dbo.tblMHCP (
     id                   bigint IDENTITY(1,1) NOT NULL PRIMARY KEY,
     nGrpPracNo           varchar(7) NULL,
@@ -220,15 +220,16 @@ BEGIN
         dRegStartDate, dSusStartDate, tStatus, tLUPUser, FK_AddressID, tVATNo, tGrpPracDicipline,
         tGrpPracSubDicipline, tPracSubDicipline, tPracType, nNumPartners, tFirstName, blnIsCo,
         tTradingName, tCoRegNo, blnDispensing, txtLastAction, blnEDI, txtEDIVAN, intBHFID,
-        tPrevStatus, FK_tblNetwork, NetworkStatus, JoinDate)
-    VALUES (
+        tPrevStatus, FK_tblNetwork, NetworkStatus, JoinDate, tTelNo, tPosCode)
+    SELECT
         @nGrpPracNo, @nPracNo, @nPartnerNo, @nSAMDONo, @fk_Values_Dicipline, @ttitle, @tInitials,
         @tPracticeName, @tsurname, @tLanguage, @tID, @tIdType, @tCountry, @tProvince, @tPlanCode,
         @tPayMethod, @tBank, @tBnkAccName, @tBnkBranch, @tBnkBranchCode, @tBnkAccNo, @tBnkAccType,
         @dRegStartDate, @dSusStartDate, @tStatus, @tLUPUser, @FK_AddressID, @tVatNo,
         @tGrpPracDicipline, @tGrpPracSubDicipline, @tPracSubDicipline, @tPracType, @nNumPartners,
         @tFirstName, @blnIsCo, @tTradingName, @tCoRegNo, @blnDispensing, @txtLastAction, @blnEDI,
-        @txtEDIVan, @intBHFID, @tPrevStatus, @fk_tblNetwork, @NetworkStatus, @JoinDate)
+        @txtEDIVan, @intBHFID, @tPrevStatus, @fk_tblNetwork, @NetworkStatus, @JoinDate, tTelNo, tPosCode
+    FROM dbo.tblAddress WHERE id = @FK_AddressID
     SET @ID = SCOPE_IDENTITY()
 END
 GO
