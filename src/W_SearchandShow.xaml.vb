@@ -243,9 +243,12 @@ Public Class w_SearchandShow
             xcmdNewProv_NEW_ADT.Parameters.Add("@tPhyProvince", SqlDbType.VarChar, 50).Value = xdrwAdd_Old(20)
             xcmdNewProv_NEW_ADT.Parameters.Add("@ID", SqlDbType.Int).Direction = ParameterDirection.Output
 
-            ' ExecuteNonQuery needs an open connection, unlike Fill. This connection is shared
-            ' with sp_InsertMHCP below and is closed on both exits of the Try.
+            ' ExecuteNonQuery needs an open connection, unlike Fill. This connection and its
+            ' transaction are shared with sp_InsertMHCP below. The address is committed only with
+            ' the MHCP row; each exit before that closes the connection, which rolls it back.
             xconNewProv_NEW_ADT.Open()
+            Dim xtrnNewProv As SqlTransaction = xconNewProv_NEW_ADT.BeginTransaction()
+            xcmdNewProv_NEW_ADT.Transaction = xtrnNewProv
             xcmdNewProv_NEW_ADT.ExecuteNonQuery()
             ' The output @ID is the new address key. It becomes @FK_AddressID of the new MHCP row,
             ' so the address must be inserted first.
@@ -278,22 +281,30 @@ Public Class w_SearchandShow
                     ' String to Date conversion reads it back under the same culture.
                     Dim x_Value As String = Date.Today.ToShortDateString
 
-                    xJoinDate = InputBox(x_Prompt, x_Title, x_Value)
+                    ' Cancel or an empty box gives "", which is no date, and stops as Cancel does.
+                    Dim x_Answer As String = InputBox(x_Prompt, x_Title, x_Value)
+                    If IsDate(x_Answer) = False Then
+                        xconNewProv_NEW_ADT.Close()
+                        Exit Sub
+                    End If
+                    xJoinDate = x_Answer
                     Dim xResignDate As Date = xdspOldAdd.Tables("CurrentMHCP").Rows(0).Item("ResignDate")
                     ' The comparison is strict, so a re-registration dated on the resign day
                     ' itself is accepted.
                     If xJoinDate < xResignDate Then
                         MsgBox("This practice resigned on " & xResignDate & ".  A new registration date must be after that date")
+                        xconNewProv_NEW_ADT.Close()
                         Exit Sub
                     End If
                 Else
+                    xconNewProv_NEW_ADT.Close()
                     Exit Sub
                 End If
             End If
 
             Dim xsqlNewMHCP As String = "[dbo].[sp_InsertAddress] @nGrpPracNo,@nPracNo,@nPartnerNo, SAMDONo,   @fk_Values_Dicipline,   @tTitle,   @tInitials,   @tPracticeName,   @tSurname,  @tLanguage,  @tID,  @tIDType,   @tCountry,   @tProvince,    @tPlanCode,  @tPayMethod,  @tBank, @tBnkAccName,  @tBnkBranch, @tBnkBranchCode,  @tBnkAccNo,  @tBnkAccType, @dRegStartDate,  @dRegEndDate,  @dSusStartDate,   @DSusEndDate,  @tStatus,  @tLUPUser,  @tLUPDate,   @FK_AddressID,  @tVATNo,   @tGrpPracDicipline,  @tGrpPracSubDicipline,  @tPracSubDicipline,   @tPracType,  @nNumPartners,   @tFirstName,   @blnIsCo,   @tTradingName,  @tCoRegNo,  @blnDispensing, @dteDispensing,   @dteRegEffDate,  @dteLastUpdate,   @txtLastAction,   @blnEDI,  @txtEDIVAN,  @intBHFID,   @tPrevStatus,  @fk_tblNetwork"
 
-            Dim xcmdNewProv As New SqlCommand("sp_InsertMHCP", xconNewProv_NEW_ADT)
+            Dim xcmdNewProv As New SqlCommand("sp_InsertMHCP", xconNewProv_NEW_ADT, xtrnNewProv)
 
             xcmdNewProv.CommandType = CommandType.StoredProcedure
             ' Values are taken by ordinal from tblMHCP, so the same column-order rule as the
@@ -369,6 +380,7 @@ Public Class w_SearchandShow
             Try
                 xcmdNewProv.ExecuteNonQuery()
                 Dim xID_MHCP As Integer = xcmdNewProv.Parameters("@ID").Value
+                xtrnNewProv.Commit()
             Catch sqlEx As SqlException
                 ' SQL Server error 2601 is a duplicate key on a unique index. Here it is read as
                 ' the practitioner already being in this network.

@@ -91,7 +91,8 @@ Public Class w_ShowAllDetails
         cmdIns.Parameters.AddWithValue("@id", xID)
         cmdIns.Parameters.AddWithValue("@network", ds.Tables("OldRec").Rows(0)("FK_tblNetwork"))
         cmdIns.Parameters.AddWithValue("@join", xJoinDate)
-        cmdIns.Parameters.AddWithValue("@resign", xResignDate)
+        ' A practice that never resigned has no ResignDate, which is logged as null.
+        cmdIns.Parameters.AddWithValue("@resign", If(xResignDate = String.Empty, CObj(DBNull.Value), xResignDate))
         cmdIns.Parameters.AddWithValue("@status", ds.Tables("OldRec").Rows(0)("NetworkStatus").ToString)
         ' Logs the user stored on the old row, who made the previous change. The current user goes
         ' into tblMHCP below.
@@ -169,6 +170,7 @@ Public Class w_ShowAllDetails
                     Btn_Left.Visibility = Windows.Visibility.Visible
                     Btn_Left.IsEnabled = False
                     Btn_Right.Visibility = Windows.Visibility.Visible
+                    Btn_Right.IsEnabled = True
                 Else
                     Btn_Left.Visibility = Windows.Visibility.Hidden
                     Btn_Right.Visibility = Windows.Visibility.Hidden
@@ -238,7 +240,7 @@ Public Class w_ShowAllDetails
                 If ds.Tables("History").Rows.Count = 0 Then
                     tabHistory.Visibility = Windows.Visibility.Hidden
                 Else
-
+                    tabHistory.Visibility = Windows.Visibility.Visible
                     DataGrid1.DataContext = ds.Tables("History").DefaultView
                     ' Column indexes follow the column order of tblNetworkLog, the same order the
                     ' insert relies on.
@@ -369,6 +371,7 @@ Public Class w_ShowAllDetails
         End If
 
         TextBox13.Text = ds.Tables("NetworkMHCP").Rows(xNextRec)("id").ToString
+        TextBox14.Text = String.Format("{0:dd-MMM-yyyy}", CDate(ds.Tables("NetworkMHCP").Rows(xNextRec)("JoinDate")))
 
         'Address details.
 
@@ -450,6 +453,7 @@ Public Class w_ShowAllDetails
         End If
 
         TextBox13.Text = ds.Tables("NetworkMHCP").Rows(xNextRec)("id").ToString
+        TextBox14.Text = String.Format("{0:dd-MMM-yyyy}", CDate(ds.Tables("NetworkMHCP").Rows(xNextRec)("JoinDate")))
 
         'Address details.
 
@@ -481,8 +485,8 @@ Public Class w_ShowAllDetails
         Dim xID As String = TextBox13.Text
         Dim xSQL As String = "Select id, [FK_tblNetwork],[JoinDate],[ResignDate],[NetworkStatus],[lstNetworkUser],[NetworkAction] from tblMHCP where id = @id"
 
+        Dim cobr As SqlConnection = New SqlConnection(My.Settings.conProv)
         Try
-            Dim cobr As SqlConnection = New SqlConnection(My.Settings.conProv)
             Dim ConnectBHF As SqlDataAdapter
             ConnectBHF = New SqlDataAdapter(xSQL, cobr)
             ConnectBHF.SelectCommand.Parameters.AddWithValue("@id", xID)
@@ -498,7 +502,7 @@ Public Class w_ShowAllDetails
             cmdIns.Parameters.AddWithValue("@id", xID)
             cmdIns.Parameters.AddWithValue("@network", ds.Tables("OldRec").Rows(0)("FK_tblNetwork"))
             cmdIns.Parameters.AddWithValue("@join", xJoinDate)
-            cmdIns.Parameters.AddWithValue("@resign", xResignDate)
+            cmdIns.Parameters.AddWithValue("@resign", If(xResignDate = String.Empty, CObj(DBNull.Value), xResignDate))
             cmdIns.Parameters.AddWithValue("@status", ds.Tables("OldRec").Rows(0)("NetworkStatus").ToString)
             cmdIns.Parameters.AddWithValue("@user", ds.Tables("OldRec").Rows(0)("lstNetworkUser").ToString)
             cmdIns.Parameters.AddWithValue("@logdate", String.Format("{0:yyyy-MM-dd}", Now))
@@ -523,6 +527,7 @@ Public Class w_ShowAllDetails
             ' The window is not reloaded, so the label still shows the join date read at load.
             MsgBox("Record is updated")
         Catch ex As Exception
+            cobr.Close()
             MsgBox("Could not update the Join date because " & vbNewLine & ex.Message.ToString)
         End Try
 
