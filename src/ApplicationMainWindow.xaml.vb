@@ -8,8 +8,7 @@ Partial Public Class MainWindow
 
     Private Sub MainWindow_Loaded(sender As Object, e As RoutedEventArgs) Handles Me.Loaded
 
-        Dim IsDebug As Boolean = False
-        Dim VersionDes As String = Me.Title.ToString
+        Dim VersionDes As String = Me.Title
 
 
         ' CurrentDeployment exists only for a ClickOnce-launched app, so a plain build takes the
@@ -22,10 +21,8 @@ Partial Public Class MainWindow
                 VersionDes = " Version - " & CType(Application.Current, Application).Info.Version.ToString
             End If
 
-            IsDebug = False
         Else
             VersionDes = "In Debug Mode"
-            IsDebug = True
         End If
 
         Me.Title = "iProvNet - Version " & VersionDes

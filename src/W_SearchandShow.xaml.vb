@@ -96,14 +96,12 @@ Public Class w_SearchandShow
             'First select the potential members from the active database
             Dim xstrQuery As String = "Select * from lstHCPAddress where " & Criteria & " Order by NameOfPractice"
 
-            Dim xconProv As New SqlConnection(My.Settings.condbITooth)
-            Dim xadpProvNo As New SqlDataAdapter(xstrQuery, xconProv)
+            Dim xconITooth As New SqlConnection(My.Settings.condbITooth)
+            Dim xadpProvNo As New SqlDataAdapter(xstrQuery, xconITooth)
             For Each xParam In xParams
                 xadpProvNo.SelectCommand.Parameters.AddWithValue(xParam.Key, xParam.Value)
             Next
             Dim xdspProvNo As New DataSet
-            Dim xdrwProvNo As DataRow
-            Dim xdtrProvNo As DataRow
             xadpProvNo.Fill(xdspProvNo, "tblHCP")
             ' Binding happens before the zero-row check, so an empty result still clears the
             ' previous list.
@@ -168,7 +166,7 @@ Public Class w_SearchandShow
         If xwhatClicked = True Then
             If xdiaGetNetwork.ComboBox1.SelectedValue Is Nothing = False Then
                 xNetworkID = xdiaGetNetwork.ComboBox1.SelectedValue.ToString
-                xstrNetworkName = xdiaGetNetwork.ComboBox1.Text.ToString
+                xstrNetworkName = xdiaGetNetwork.ComboBox1.Text
                 xJoinDate = xdiaGetNetwork.DatePicker1.SelectedDate
             Else
                 MsgBox("A network must be selected")
@@ -186,12 +184,10 @@ Public Class w_SearchandShow
             Exit Sub
         End If
 
-        ' Despite its name, xgrpPracNo holds the address id that the register row points at, and
-        ' it selects the tblAddress row.
-        Dim xgrpPracNo As Integer = xrec.item("FK_AddressID")
+        Dim xAddressID As Integer = xrec.item("FK_AddressID")
         Dim xID As Integer = xrec.item("id")
 
-        Dim xstrOldAddress As String = "Select * from tblAddress where id = " & xgrpPracNo
+        Dim xstrOldAddress As String = "Select * from tblAddress where id = " & xAddressID
         Dim xstrOldMHCPRecord As String = "Select * from tblMHCP where id = " & xID
 
         ' The source rows are read from condbITooth, and the new rows are written to conProv.
@@ -212,8 +208,6 @@ Public Class w_SearchandShow
             xdrwAdd_Old = xdspOldAdd.Tables(0).Rows(0)
 
             'First insert into Address table
-
-            Dim xstrNewProv_ADT As String = "[dbo].[sp_InsertAddress] @tType,@tPhAd1, @tPhAd2, @tPhAd3, @tPhAd4, @tPhPosCode, @tPosAd1,  @tPosAd2,  @tPosAd3,   @tPosAd4,  @tPosCode,   @tTelNo,  @tFaxNo,   @tCelNo,   @tEmail, @tEMGTelNo, @tPosCountry,   @tPosProvince,  @tPhyCountry,  @tPhyProvince, @ID"
 
             Dim xconNewProv_NEW_ADT = New SqlConnection(My.Settings.conProv)
             Dim xcmdNewProv_NEW_ADT As New SqlCommand("sp_InsertAddress", xconNewProv_NEW_ADT)
@@ -301,8 +295,6 @@ Public Class w_SearchandShow
                     Exit Sub
                 End If
             End If
-
-            Dim xsqlNewMHCP As String = "[dbo].[sp_InsertAddress] @nGrpPracNo,@nPracNo,@nPartnerNo, SAMDONo,   @fk_Values_Dicipline,   @tTitle,   @tInitials,   @tPracticeName,   @tSurname,  @tLanguage,  @tID,  @tIDType,   @tCountry,   @tProvince,    @tPlanCode,  @tPayMethod,  @tBank, @tBnkAccName,  @tBnkBranch, @tBnkBranchCode,  @tBnkAccNo,  @tBnkAccType, @dRegStartDate,  @dRegEndDate,  @dSusStartDate,   @DSusEndDate,  @tStatus,  @tLUPUser,  @tLUPDate,   @FK_AddressID,  @tVATNo,   @tGrpPracDicipline,  @tGrpPracSubDicipline,  @tPracSubDicipline,   @tPracType,  @nNumPartners,   @tFirstName,   @blnIsCo,   @tTradingName,  @tCoRegNo,  @blnDispensing, @dteDispensing,   @dteRegEffDate,  @dteLastUpdate,   @txtLastAction,   @blnEDI,  @txtEDIVAN,  @intBHFID,   @tPrevStatus,  @fk_tblNetwork"
 
             Dim xcmdNewProv As New SqlCommand("sp_InsertMHCP", xconNewProv_NEW_ADT, xtrnNewProv)
 
@@ -439,14 +431,14 @@ Public Class w_SearchandShow
     End Sub
 
     Private Sub Sort(sortBy As String, direction As ListSortDirection)
-        Dim dataView__1 As ICollectionView = CollectionViewSource.GetDefaultView(ListView1.ItemsSource)
+        Dim dataView As ICollectionView = CollectionViewSource.GetDefaultView(ListView1.ItemsSource)
 
         ' Clearing first keeps a single sort key, so the new column replaces the previous one
         ' rather than adding to it.
-        dataView__1.SortDescriptions.Clear()
+        dataView.SortDescriptions.Clear()
         Dim sd As New SortDescription(sortBy, direction)
-        dataView__1.SortDescriptions.Add(sd)
-        dataView__1.Refresh()
+        dataView.SortDescriptions.Add(sd)
+        dataView.Refresh()
     End Sub
 
     ''' <summary>
@@ -456,10 +448,10 @@ Public Class w_SearchandShow
     ''' </summary>
     Private Function CheckDuplicate(xGrpPrac As String, xPrac As String, xNetworkID As Integer)
 
-        Dim xstrMsg As String
-        xstrMsg = "Select * from tblMHCP where nGrpPracNo = @nGrpPracNo and nPracNo = @nPracNo and FK_tblNetwork = " & xNetworkID & " and NetworkStatus = 'Active'"
+        Dim xstrQuery As String
+        xstrQuery = "Select * from tblMHCP where nGrpPracNo = @nGrpPracNo and nPracNo = @nPracNo and FK_tblNetwork = " & xNetworkID & " and NetworkStatus = 'Active'"
         Dim xconConn As New SqlConnection(My.Settings.conProv)
-        Dim xadap As New SqlDataAdapter(xstrMsg, xconConn)
+        Dim xadap As New SqlDataAdapter(xstrQuery, xconConn)
         ' A parameter whose value is Nothing is not sent to the server, so the query would fail
         ' for a missing parameter. Nothing is therefore mapped to an empty string.
         xadap.SelectCommand.Parameters.AddWithValue("@nGrpPracNo", If(xGrpPrac, String.Empty))

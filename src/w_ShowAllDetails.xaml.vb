@@ -54,7 +54,7 @@ Public Class w_ShowAllDetails
         ' Tag must be set before the window loads, as practice number and group practice number
         ' joined by "|", e.g. "123|456". A Tag without "|" makes index 1 throw here.
         Dim xPracGrpPrac As String = Me.Tag.ToString
-        Dim xPrac_Grp As String() = xPracGrpPrac.Split(CChar("|"))
+        Dim xPrac_Grp As String() = xPracGrpPrac.Split("|"c)
 
         LoadDisplay(xPrac_Grp(0), xPrac_Grp(1))
     End Sub
@@ -71,14 +71,14 @@ Public Class w_ShowAllDetails
         Dim xID As String = TextBox13.Text
         Dim xSQL As String = "Select id, [FK_tblNetwork],[JoinDate],[ResignDate],[NetworkStatus],[lstNetworkUser],[NetworkAction] from tblMHCP where id = @id"
 
-        Dim cobr As SqlConnection = New SqlConnection(My.Settings.conProv)
-        Dim ConnectBHF As SqlDataAdapter
-        ConnectBHF = New SqlDataAdapter(xSQL, cobr)
-        ConnectBHF.SelectCommand.Parameters.AddWithValue("@id", xID)
+        Dim conprov As SqlConnection = New SqlConnection(My.Settings.conProv)
+        Dim ConnectProv As SqlDataAdapter
+        ConnectProv = New SqlDataAdapter(xSQL, conprov)
+        ConnectProv.SelectCommand.Parameters.AddWithValue("@id", xID)
         ' Fill appends to an existing table, so without this clear Rows(0) could still be the row
         ' read by an earlier click.
         If ds.Tables.Contains("OldRec") Then ds.Tables("OldRec").Clear()
-        ConnectBHF.Fill(ds, "OldRec")
+        ConnectProv.Fill(ds, "OldRec")
 
         Dim xJoinDate = String.Format("{0:yyyy-MM-dd}", ds.Tables("OldRec").Rows(0)("JoinDate"))
         Dim xResignDate As String = String.Format("{0:yyyy-MM-dd}", ds.Tables("OldRec").Rows(0)("ResignDate"))
@@ -87,7 +87,7 @@ Public Class w_ShowAllDetails
         ' tblNetworkLog. Adding or reordering a column there changes what this insert writes.
         xInsert = "Insert into tblNetworkLog Values(@id, @network, @join, @resign, @status, @user, @logdate, @action)"
 
-        Dim cmdIns = New SqlCommand(xInsert, cobr)
+        Dim cmdIns = New SqlCommand(xInsert, conprov)
         cmdIns.Parameters.AddWithValue("@id", xID)
         cmdIns.Parameters.AddWithValue("@network", ds.Tables("OldRec").Rows(0)("FK_tblNetwork"))
         cmdIns.Parameters.AddWithValue("@join", xJoinDate)
@@ -100,20 +100,20 @@ Public Class w_ShowAllDetails
         cmdIns.Parameters.AddWithValue("@logdate", String.Format("{0:yyyy-MM-dd}", Now))
         cmdIns.Parameters.AddWithValue("@action", ds.Tables("OldRec").Rows(0)("NetworkAction").ToString)
 
-        cobr.Open()
+        conprov.Open()
         cmdIns.ExecuteNonQuery()
 
         ' The text 'Resign' must match the check in LoadDisplay and the paging handlers, which
         ' hide the Resign button and add the resign date to the label.
         xUpdate = "Update tblMHCP Set NetworkStatus = 'Resign', ResignDate = @date, NetworkAction = 'Resigned', lstNetworkUser = @user Where id = @id"
 
-        Dim cmd = New SqlCommand(xUpdate, cobr)
+        Dim cmd = New SqlCommand(xUpdate, conprov)
         cmd.Parameters.AddWithValue("@date", xDate)
         cmd.Parameters.AddWithValue("@user", Security.Principal.WindowsIdentity.GetCurrent.Name)
         cmd.Parameters.AddWithValue("@id", xID)
 
         cmd.ExecuteNonQuery()
-        cobr.Close()
+        conprov.Close()
 
         MsgBox("The practice was marked as resigned")
 
@@ -139,9 +139,7 @@ Public Class w_ShowAllDetails
         ConnectProv = New SqlDataAdapter(xSQL1, conprov)
         ConnectProv.SelectCommand.Parameters.AddWithValue("@prac", xPrac)
         ConnectProv.SelectCommand.Parameters.AddWithValue("@grpprac", xGrpPrac)
-        ' Filled as "NetWorkMHCP" but read as "NetworkMHCP". The DataSet lookup ignores case while
-        ' only one table has that name.
-        ConnectProv.Fill(ds, "NetWorkMHCP")
+        ConnectProv.Fill(ds, "NetworkMHCP")
 
         ' Any exception below leaves the fields set so far and stops there without a message. This
         ' includes CStr on a null column, a missing address row and a missing non-network row.
@@ -156,7 +154,7 @@ Public Class w_ShowAllDetails
 
                 'Fetch the related record in the Address table
                 xAddr = CInt(ds.Tables("NetworkMHCP").Rows(0)("FK_AddressId"))
-                xSQL3 = "Select * from tblAddress where id = " & CStr(xAddr)
+                xSQL3 = "Select * from tblAddress where id = " & xAddr
 
                 Dim ConnectAddr As SqlDataAdapter
                 ConnectAddr = New SqlDataAdapter(xSQL3, conprov)
@@ -269,7 +267,7 @@ Public Class w_ShowAllDetails
 
                 'Fetch the related record in the Address table
                 xAddr = CInt(ds.Tables("BHFMHCP").Rows(0)("FK_AddressId"))
-                xSQL5 = "Select * from tblAddress where id = " & CStr(xAddr)
+                xSQL5 = "Select * from tblAddress where id = " & xAddr
 
                 Dim ConnectAddBHF As SqlDataAdapter
                 ConnectAddBHF = New SqlDataAdapter(xSQL5, conBHF)
@@ -327,7 +325,7 @@ Public Class w_ShowAllDetails
 
         Try
             xAddr = CInt(ds.Tables("NetworkMHCP").Rows(xNextRec)("FK_AddressId"))
-            xSQL3 = "Select * from tblAddress where id = " & CStr(xAddr)
+            xSQL3 = "Select * from tblAddress where id = " & xAddr
 
             Dim conprov As SqlConnection = New SqlConnection(My.Settings.conProv)
 
@@ -409,7 +407,7 @@ Public Class w_ShowAllDetails
 
         Try
             xAddr = CInt(ds.Tables("NetworkMHCP").Rows(xNextRec)("FK_AddressId"))
-            xSQL3 = "Select * from tblAddress where id = " & CStr(xAddr)
+            xSQL3 = "Select * from tblAddress where id = " & xAddr
 
             Dim conprov As SqlConnection = New SqlConnection(My.Settings.conProv)
 
@@ -485,20 +483,20 @@ Public Class w_ShowAllDetails
         Dim xID As String = TextBox13.Text
         Dim xSQL As String = "Select id, [FK_tblNetwork],[JoinDate],[ResignDate],[NetworkStatus],[lstNetworkUser],[NetworkAction] from tblMHCP where id = @id"
 
-        Dim cobr As SqlConnection = New SqlConnection(My.Settings.conProv)
+        Dim conprov As SqlConnection = New SqlConnection(My.Settings.conProv)
         Try
-            Dim ConnectBHF As SqlDataAdapter
-            ConnectBHF = New SqlDataAdapter(xSQL, cobr)
-            ConnectBHF.SelectCommand.Parameters.AddWithValue("@id", xID)
+            Dim ConnectProv As SqlDataAdapter
+            ConnectProv = New SqlDataAdapter(xSQL, conprov)
+            ConnectProv.SelectCommand.Parameters.AddWithValue("@id", xID)
             If ds.Tables.Contains("OldRec") Then ds.Tables("OldRec").Clear()
-            ConnectBHF.Fill(ds, "OldRec")
+            ConnectProv.Fill(ds, "OldRec")
 
             Dim xJoinDate = String.Format("{0:yyyy-MM-dd}", ds.Tables("OldRec").Rows(0)("JoinDate"))
             Dim xResignDate As String = String.Format("{0:yyyy-MM-dd}", ds.Tables("OldRec").Rows(0)("ResignDate"))
 
             xInsert = "Insert into tblNetworkLog Values(@id, @network, @join, @resign, @status, @user, @logdate, @action)"
 
-            Dim cmdIns = New SqlCommand(xInsert, cobr)
+            Dim cmdIns = New SqlCommand(xInsert, conprov)
             cmdIns.Parameters.AddWithValue("@id", xID)
             cmdIns.Parameters.AddWithValue("@network", ds.Tables("OldRec").Rows(0)("FK_tblNetwork"))
             cmdIns.Parameters.AddWithValue("@join", xJoinDate)
@@ -508,12 +506,12 @@ Public Class w_ShowAllDetails
             cmdIns.Parameters.AddWithValue("@logdate", String.Format("{0:yyyy-MM-dd}", Now))
             cmdIns.Parameters.AddWithValue("@action", ds.Tables("OldRec").Rows(0)("NetworkAction").ToString)
 
-            cobr.Open()
+            conprov.Open()
             cmdIns.ExecuteNonQuery()
 
             xUpdate = "Update tblMHCP Set JoinDate = @joindate, NetworkAction = 'JoinDate Chd', lstNetworkUser = @user Where id = @id"
 
-            Dim cmd = New SqlCommand(xUpdate, cobr)
+            Dim cmd = New SqlCommand(xUpdate, conprov)
             ' Passed as text, so SQL Server does the conversion. If the text cannot be converted,
             ' the update fails and the message below shows the error, while the log row inserted
             ' above remains.
@@ -522,13 +520,13 @@ Public Class w_ShowAllDetails
             cmd.Parameters.AddWithValue("@id", xID)
 
             cmd.ExecuteNonQuery()
-            cobr.Close()
+            conprov.Close()
 
             ' The window is not reloaded, so the label still shows the join date read at load.
             MsgBox("Record is updated")
         Catch ex As Exception
-            cobr.Close()
-            MsgBox("Could not update the Join date because " & vbNewLine & ex.Message.ToString)
+            conprov.Close()
+            MsgBox("Could not update the Join date because " & vbNewLine & ex.Message)
         End Try
 
     End Sub
