@@ -20,7 +20,6 @@ Partial Public Class MainWindow
             Else
                 VersionDes = " Version - " & CType(Application.Current, Application).Info.Version.ToString
             End If
-
         Else
             VersionDes = "In Debug Mode"
         End If
